@@ -18,8 +18,12 @@ Public Class Form1
         Dim operaciones As New Operations.Operaciones()
 
         ' CDbl parses with the current culture's decimal separator and throws InvalidCastException
-        ' on empty or non-numeric text. Nothing here catches it.
-        Result.Text = operaciones.suma(CDbl(numero1), CDbl(numero2))
+        ' on empty or non-numeric text, OverflowException past Double's range; Result then says so.
+        Try
+            Result.Text = operaciones.suma(CDbl(numero1), CDbl(numero2))
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+            Result.Text = "Número no válido"
+        End Try
     End Sub
 
     Private Sub resta_Click(sender As Object, e As EventArgs) Handles resta.Click
@@ -31,7 +35,11 @@ Public Class Form1
 
         Dim operaciones As New Operations.Operaciones()
 
-        Result.Text = operaciones.resta(CDbl(numero1), CDbl(numero2))
+        Try
+            Result.Text = operaciones.resta(CDbl(numero1), CDbl(numero2))
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+            Result.Text = "Número no válido"
+        End Try
     End Sub
 
     Private Sub multiplicacion_Click(sender As Object, e As EventArgs) Handles multiplicacion.Click
@@ -43,7 +51,11 @@ Public Class Form1
 
         Dim operaciones As New Operations.Operaciones()
 
-        Result.Text = operaciones.multiplicacion(CDbl(numero1), CDbl(numero2))
+        Try
+            Result.Text = operaciones.multiplicacion(CDbl(numero1), CDbl(numero2))
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+            Result.Text = "Número no válido"
+        End Try
     End Sub
 
     Private Sub division_Click(sender As Object, e As EventArgs) Handles division.Click
@@ -55,7 +67,11 @@ Public Class Form1
 
         Dim operaciones As New Operations.Operaciones()
 
-        Result.Text = operaciones.division(CDbl(numero1), CDbl(numero2))
+        Try
+            Result.Text = operaciones.division(CDbl(numero1), CDbl(numero2))
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+            Result.Text = "Número no válido"
+        End Try
     End Sub
 
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click

@@ -17,13 +17,18 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub EmptyBoxThrowsAndResultKeepsItsText()
+    <Theory>
+    <InlineData("suma", "")>
+    <InlineData("resta", "abc")>
+    <InlineData("multiplicacion", "1e999")>
+    <InlineData("division", "")>
+    Public Sub BadNumberShowsAnErrorInResult(boton As String, numero2 As String)
         Using form As New Form1()
             form.Show()
             form.Controls("TextBox1").Text = "8"
-            Assert.Throws(Of InvalidCastException)(Sub() DirectCast(form.Controls("suma"), Button).PerformClick())
-            Assert.Equal("Resultado", form.Controls("Result").Text)
+            form.Controls("TextBox2").Text = numero2
+            DirectCast(form.Controls(boton), Button).PerformClick()
+            Assert.Equal("Número no válido", form.Controls("Result").Text)
         End Using
     End Sub
 End Class
