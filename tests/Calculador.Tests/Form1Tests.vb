@@ -3,32 +3,21 @@
 ''' </summary>
 Public Class Form1Tests
     <Theory>
-    <InlineData("suma", "10")>
-    <InlineData("resta", "6")>
-    <InlineData("multiplicacion", "16")>
-    <InlineData("division", "4")>
-    Public Sub EachButtonShowsItsResult(boton As String, esperado As String)
-        Using form As New Form1()
-            form.Show()
-            form.Controls("TextBox1").Text = "8"
-            form.Controls("TextBox2").Text = "2"
-            DirectCast(form.Controls(boton), Button).PerformClick()
-            Assert.Equal(esperado, form.Controls("Result").Text)
-        End Using
-    End Sub
-
-    <Theory>
-    <InlineData("suma", "")>
-    <InlineData("resta", "abc")>
-    <InlineData("multiplicacion", "1e999")>
-    <InlineData("division", "")>
-    Public Sub BadNumberShowsAnErrorInResult(boton As String, numero2 As String)
+    <InlineData("suma", "2", "10")>
+    <InlineData("resta", "2", "6")>
+    <InlineData("multiplicacion", "2", "16")>
+    <InlineData("division", "2", "4")>
+    <InlineData("suma", "", "Número no válido")>
+    <InlineData("resta", "abc", "Número no válido")>
+    <InlineData("multiplicacion", "1e999", "Número no válido")>
+    <InlineData("division", "", "Número no válido")>
+    Public Sub EachButtonShowsItsResult(boton As String, numero2 As String, esperado As String)
         Using form As New Form1()
             form.Show()
             form.Controls("TextBox1").Text = "8"
             form.Controls("TextBox2").Text = numero2
             DirectCast(form.Controls(boton), Button).PerformClick()
-            Assert.Equal("Número no válido", form.Controls("Result").Text)
+            Assert.Equal(esperado, form.Controls("Result").Text)
         End Using
     End Sub
 End Class
